@@ -19,7 +19,7 @@ Partial Public Class Form1
                 ch1 = ch1 & Chr(RX(i))
             Next
             If ch1 = "#HELLO" Then
-                Label24.Text = CStr(len2)
+                Label24.Text = CStr(len1)
                 TextBox6.Text = ""
                 TextBox6.Text = ch1
                 ' Packet layout: 6 header bytes, then the 512-byte EEPROM image at packet offsets
@@ -634,7 +634,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Controls filled before the failure keep their new values; the rest keep their old
             ' ones.
-            MsgBox("Parameters fill a mistake, re-write the modified" & vbCrLf & "Address： 0x" & Hex(Val(addr1)))
+            MsgBox("Parameters fill a mistake, re-write the modified" & vbCrLf & "Address： 0x" & Hex(Val(j)))
         End Try
     End Sub
 

@@ -53,7 +53,13 @@ Partial Public Class Form1
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Label21 As System.Windows.Forms.Label
 
-    Private Property ws As Object
+    ' The received packet, the 512-byte settings image, the status bytes and the packet to send.
+    Dim RX() As Byte
+    Dim EEPROM(511) As Byte
+    Dim STATUS() As Byte
+    Dim TX_BUF() As Byte
+    Dim STATUS_TXT As String
+    Dim WX_TXT As String
 
 
     ''' <summary>
