@@ -50,7 +50,7 @@ Module TncStandIn
             Dim command = Text(request)
             Console.WriteLine("received " & If(request.Count > Header.Length AndAlso command.StartsWith(Header), Header & " with a " & (request.Count - Header.Length) & "-byte image", command))
             If command = Header Then
-                Dim reply = Header.Select(Function(c) CByte(AscW(c))).Concat(image).Concat(Encoding.ASCII.GetBytes(Status())).ToArray()
+                Dim reply = Encoding.ASCII.GetBytes(Header).Concat(image).Concat(Encoding.ASCII.GetBytes(Status())).ToArray()
                 stream.Write(reply, 0, reply.Length)
             ElseIf command.StartsWith(Header) AndAlso request.Count = Header.Length + 512 Then
                 image = request.Skip(Header.Length).ToArray()
