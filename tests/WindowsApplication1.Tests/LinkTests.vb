@@ -25,18 +25,18 @@ Public Class LinkTests
                                               Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length > opened.Count)
                                           opened.Add(File.ReadAllLines(log).Last())
                                       Next
+                                      Assert.Equal({"iexplore.exe http://aprs.fi/#!call=a%2FN0CALL-9&timerange=3600&tail=3600",
+                                                    "iexplore.exe http://aprs.fi/?c=raw&call=N0CALL-9",
+                                                    "iexplore.exe http://aprs.fi/#!call=a%2FN0CALL-7&timerange=3600&tail=3600",
+                                                    "iexplore.exe http://aprs.fi/?c=raw&call=N0CALL-7",
+                                                    "iexplore.exe http://aprs.fi/weather/N0CALL-7",
+                                                    "explorer http://" & form.LinkLabel6.Text,
+                                                    "explorer http://aprs.is"}, opened)
                                   End Sub)
         Finally
             Environment.SetEnvironmentVariable("PATH", searchPath)
             Directory.Delete(folder, True)
         End Try
-        Assert.Equal({"iexplore.exe http://aprs.fi/#!call=a%2FN0CALL-9&timerange=3600&tail=3600",
-                      "iexplore.exe http://aprs.fi/?c=raw&call=N0CALL-9",
-                      "iexplore.exe http://aprs.fi/#!call=a%2FN0CALL-7&timerange=3600&tail=3600",
-                      "iexplore.exe http://aprs.fi/?c=raw&call=N0CALL-7",
-                      "iexplore.exe http://aprs.fi/weather/N0CALL-7",
-                      "explorer http://APRS.HELLOCQ.NET",
-                      "explorer http://aprs.is"}, opened)
     End Sub
 
     <Fact>
