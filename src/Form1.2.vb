@@ -15,7 +15,7 @@ Partial Public Class Form1
             AxWinsock1.GetData(RX)
             ch1 = ""
             ' The first six bytes are the header, read as characters and compared with "#HELLO".
-            For i = 0 To 5
+            For i = 0 To Math.Min(5, len1 - 1)
                 ch1 = ch1 & Chr(RX(i))
             Next
             If ch1 = "#HELLO" Then
@@ -101,6 +101,7 @@ Partial Public Class Form1
 
                 ' Bytes 0..6 hold a text field of up to 7 characters; a zero byte ends it early.
                 j = 0
+                TextBox1.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do
@@ -114,6 +115,7 @@ Partial Public Class Form1
 
                 ' Bytes 9..15 hold a text field of up to 7 characters, zero-terminated.
                 j = 9
+                TextBox3.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do
@@ -131,6 +133,7 @@ Partial Public Class Form1
 
                 ' Bytes 64..126 hold a text field of up to 63 characters, zero-terminated.
                 j = 64
+                TextBox39.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do
@@ -213,6 +216,7 @@ Partial Public Class Form1
                 ' with no zero check, so zero bytes end up in the text.
                 TextBox10.Text = Chr(EEPROM(j))
                 j = 145
+                TextBox43.Text = ""
                 Do
                     TextBox43.Text = TextBox43.Text & Chr(EEPROM(j))
                     j = j + 1
@@ -222,6 +226,7 @@ Partial Public Class Form1
                 j = 153
                 TextBox11.Text = Chr(EEPROM(j))
                 j = 154
+                TextBox9.Text = ""
                 Do
                     TextBox9.Text = TextBox9.Text & Chr(EEPROM(j))
                     j = j + 1
@@ -231,6 +236,7 @@ Partial Public Class Form1
                 TextBox12.Text = Chr(EEPROM(j))
                 ' Bytes 164..239 hold up to 76 characters, zero-terminated.
                 j = 164
+                TextBox13.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do
@@ -288,6 +294,7 @@ Partial Public Class Form1
                 ' Bytes 273..280 (8 characters) and 282..290 (9 characters) are read at fixed
                 ' length, without zero checks.
                 j = 273
+                TextBox24.Text = ""
                 Do
                     TextBox24.Text = TextBox24.Text & Chr(EEPROM(j))
                     j = j + 1
@@ -296,6 +303,7 @@ Partial Public Class Form1
                 j = 281
                 TextBox47.Text = Chr(EEPROM(j))
                 j = 282
+                TextBox7.Text = ""
                 Do
                     TextBox7.Text = TextBox7.Text & Chr(EEPROM(j))
                     j = j + 1
@@ -305,6 +313,7 @@ Partial Public Class Form1
                 TextBox48.Text = Chr(EEPROM(j))
                 ' Bytes 325..381 hold up to 57 characters, zero-terminated.
                 j = 325
+                TextBox44.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do
@@ -502,6 +511,7 @@ Partial Public Class Form1
 
                 j = 432
                 ' Bytes 432..495 hold up to 64 characters, zero-terminated.
+                TextBox8.Text = ""
                 Do
                     If EEPROM(j) = 0 Then
                         Exit Do

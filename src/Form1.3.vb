@@ -261,7 +261,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Sends "#INSTALL" only when CtlState is 7, and CLEAN runs first whatever the state.
-    ''' Exceptions from SendData are caught with no message, so a failed send shows nothing.
+    ''' An exception from SendData is shown in a message box.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Try
@@ -273,6 +273,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -288,6 +289,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

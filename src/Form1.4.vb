@@ -463,7 +463,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The test commands are sent as plain text. Any send error is ignored without a message.
+    ''' The test commands are sent as plain text. A send error is shown in a message box.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
@@ -473,6 +473,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch EX As Exception
+            MsgBox(EX.Message)
         End Try
     End Sub
 
@@ -484,6 +485,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch EX As Exception
+            MsgBox(EX.Message)
         End Try
     End Sub
 
@@ -495,6 +497,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch EX As Exception
+            MsgBox(EX.Message)
         End Try
     End Sub
 
@@ -506,6 +509,7 @@ Partial Public Class Form1
                 MsgBox("Network is not linked")
             End If
         Catch EX As Exception
+            MsgBox(EX.Message)
         End Try
     End Sub
 

@@ -207,11 +207,12 @@ Partial Public Class Form1
                 ' The request is the literal text "#HELLO". No reply is read in this method.
                 AxWinsock1.SendData("#HELLO")
             Else
-                ' Shown only when the socket is not connected. Any exception raised above ends the
-                ' click with no message at all.
+                ' Shown only when the socket is not connected. Any exception raised above is shown
+                ' in a message box instead.
                 MsgBox("Network is not linked")
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

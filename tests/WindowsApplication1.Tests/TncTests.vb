@@ -51,6 +51,9 @@ Public Class TncTests
                                   Assert.Equal("1013 Pa", form.Label66.Text)
                                   Assert.Equal(CStr(reply.Length), form.Label24.Text)
                                   Assert.StartsWith("#HELLO" & vbCrLf & vbCrLf & "4E 30 43 41 4C 4C 00 09 ", form.TextBox6.Text)
+                                  form.Label62.Text = " - - "
+                                  Assert.Empty(Run(Sub() form.AxWinsock1.SendData("#HELLO"), Function() form.Label62.Text <> " - - "))
+                                  Assert.Equal({"N0CALL", "2500.00N", "stand-in"}, {form.TextBox1.Text, form.TextBox43.Text, form.TextBox13.Text})
                               End Sub)
     End Sub
 
@@ -142,6 +145,10 @@ Public Class TncTests
                                   Click(form.Button2, Function() form.RichTextBox1.Text <> "")
                                   Assert.EndsWith("  short reply", form.RichTextBox1.Text)
                                   Assert.True(Date.TryParse(form.RichTextBox1.Text.Replace("  short reply", ""), Nothing))
+                                  Click(form.Button5)
+                                  Answer("OK")
+                                  Connect(form)
+                                  Assert.Empty(Click(form.Button2, Function() form.RichTextBox1.Text.EndsWith("OK")))
                                   Click(form.Button5)
                                   Answer(Hello("fw 3" & vbCrLf & "127.0.0.1"))
                                   Connect(form)
