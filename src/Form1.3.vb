@@ -58,9 +58,9 @@ Partial Public Class Form1
 
         Try
             If Button5.Text = "Connection" Then
-                ' If the control is already connected (state 7) while the caption still says
+                ' If the control is already connected while the caption still says
                 ' "Connection", nothing changes and no second connect is attempted.
-                If (AxWinsock1.CtlState = 7) Then Exit Sub
+                If (AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected) Then Exit Sub
                 AxWinsock1.RemoteHost = TextBox31.Text
                 ' The device is always reached on fixed port 60000. Only the host comes from the
                 ' form.
@@ -260,14 +260,14 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sends "#INSTALL" only when CtlState is 7, and CLEAN runs first whatever the state.
+    ''' Sends "#INSTALL" only when the socket is connected, and CLEAN runs first whatever the state.
     ''' An exception from SendData is shown in a message box.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         Try
             CLEAN()
 
-            If (AxWinsock1.CtlState = 7) Then
+            If (AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected) Then
                 AxWinsock1.SendData("#INSTALL")
             Else
                 MsgBox("Network is not linked")
@@ -283,7 +283,7 @@ Partial Public Class Form1
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Try
             CLEAN()
-            If (AxWinsock1.CtlState = 7) Then
+            If (AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected) Then
                 AxWinsock1.SendData("#RESET")
             Else
                 MsgBox("Network is not linked")

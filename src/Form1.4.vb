@@ -442,8 +442,7 @@ Partial Public Class Form1
             Next l
 
             TextBox5.Text = "#HELLO" & s0 & vbCrLf
-            ' State 7 is the Winsock control's connected state.
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 AxWinsock1.SendData(TX_BUF)
                 ' The device restarts after taking the image, so the link is closed and the button
                 ' reset for a fresh connection.
@@ -467,7 +466,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Try
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 AxWinsock1.SendData("#GATE_RF_TEST")
             Else
                 MsgBox("Network is not linked")
@@ -479,7 +478,7 @@ Partial Public Class Form1
 
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         Try
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 AxWinsock1.SendData("#GATE_IS_TEST")
             Else
                 MsgBox("Network is not linked")
@@ -491,7 +490,7 @@ Partial Public Class Form1
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         Try
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 AxWinsock1.SendData("#WX_RF_TEST")
             Else
                 MsgBox("Network is not linked")
@@ -503,7 +502,7 @@ Partial Public Class Form1
 
     Private Sub Button9_Click(sender As Object, e As EventArgs) Handles Button9.Click
         Try
-            If AxWinsock1.CtlState = 7 Then
+            If AxWinsock1.CtlState = MSWinsockLib.StateConstants.sckConnected Then
                 AxWinsock1.SendData("#WX_IS_TEST")
             Else
                 MsgBox("Network is not linked")
