@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' RichTextBox1.
     ''' </summary>
     Private Sub AxWinsock1_DataArrival(ByVal sender As System.Object, ByVal e As AxMSWinsockLib.DMSWinsockControlEvents_DataArrivalEvent) Handles AxWinsock1.DataArrival
-        Dim addr1, len2, statusLen As Integer
+        Dim statusLen As Integer
         Dim ch1 As String, i, j, len1 As Integer
         'ensure error received data
         Try
@@ -20,7 +20,6 @@ Partial Public Class Form1
             Next
             If ch1 = "#HELLO" Then
                 Label24.Text = CStr(len1)
-                TextBox6.Text = ""
                 TextBox6.Text = ch1
                 ' Packet layout: 6 header bytes, then the 512-byte EEPROM image at packet offsets
                 ' 6..517, then status text from offset 518. EEPROM(i) is RX(i + 6).
@@ -56,9 +55,8 @@ Partial Public Class Form1
                     STATUS(i) = RX(j)
                     j = j + 1
 
-                    Dim t As Integer = Val(STATUS(i))
-                    STATUS_TXT = STATUS_TXT & Chr(t)
-                    TextBox6.Text = TextBox6.Text & Chr(t)
+                    STATUS_TXT = STATUS_TXT & Chr(STATUS(i))
+                    TextBox6.Text = TextBox6.Text & Chr(STATUS(i))
                 Next
                 '----------------START------------
                 j = 16
@@ -644,7 +642,7 @@ Partial Public Class Form1
         Catch ex As Exception
             ' Controls filled before the failure keep their new values; the rest keep their old
             ' ones.
-            MsgBox("Parameters fill a mistake, re-write the modified" & vbCrLf & "Address： 0x" & Hex(Val(j)))
+            MsgBox("Parameters fill a mistake, re-write the modified" & vbCrLf & "Address： 0x" & Hex(j))
         End Try
     End Sub
 

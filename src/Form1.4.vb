@@ -457,7 +457,7 @@ Partial Public Class Form1
             ' failing field. For example, an empty TextBox10 makes Asc raise at 144, reported as
             ' 0x90.
             MsgBox("Parameters fill a mistake, re-write the modified" & vbCrLf & _
-                   "Address： 0x" & Hex(Val(i)))
+                   "Address： 0x" & Hex(i))
         End Try
     End Sub
 
