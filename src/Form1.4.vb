@@ -1,5 +1,4 @@
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Packs every form field into a 512-byte image at fixed offsets, prefixes "#HELLO" and sends

@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents Label87 As System.Windows.Forms.Label
     Friend WithEvents Label81 As System.Windows.Forms.Label
